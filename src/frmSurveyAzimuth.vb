@@ -42,7 +42,7 @@ Public Class frmSurveyAzimuth
     End Sub
     ' This will print the form to the selected printer.
     Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
-        PrintForm1.Print(Me, Printing.PrintAction.PrintToPrinter)
+        PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
     End Sub
     ' This will save the data on screen to an organized text file to be re-opened by this program. The data will be stored as string and numbers to make it easy to recall.
     ' Open a stream writer, write to the text file, and close the StreamWriter
