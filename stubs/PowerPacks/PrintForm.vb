@@ -23,6 +23,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
+            printForm.Refresh()
             Dim area As Rectangle
             If printFormOption = PrintOption.ClientAreaOnly Then
                 area = printForm.RectangleToScreen(printForm.ClientRectangle)

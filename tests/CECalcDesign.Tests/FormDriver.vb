@@ -38,6 +38,40 @@ Module FormDriver
         ClickAnswering(AddressOf item.PerformClick, Sub(d) d.AcceptButton.PerformClick())
     End Sub
 
+    ''' <summary>A control or component of a window, found by the name its designer gives it.</summary>
+    Function Part(ByVal form As Form, ByVal name As String) As Object
+        Return form.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form)
+    End Function
+
+    ''' <summary>
+    ''' Types the inputs (name, text pairs in the order the window saves them), clicks Calculate and
+    ''' checks the results (name, text pairs); then saves, clears, opens the file again and checks
+    ''' that the file holds title, units, inputs and results one a line and that all come back.
+    ''' </summary>
+    Sub CheckCalculator(ByVal form As Form, ByVal inputs As String(), ByVal results As String())
+        Dim lines As New List(Of String) From {"Title " & form.Name, "English"}
+        Part(form, "txtbxTitle").Text = lines(0)
+        For i As Integer = 0 To inputs.Length - 1 Step 2
+            Part(form, inputs(i)).Text = inputs(i + 1)
+            lines.Add(inputs(i + 1))
+        Next
+        Part(form, "btnCalculate").PerformClick()
+        For i As Integer = 0 To results.Length - 1 Step 2
+            Assert.Equal(results(i + 1), Part(form, results(i)).Text)
+            lines.Add(results(i + 1))
+        Next
+        Dim file = TempFile()
+        ClickFileDialog(Part(form, "ToolStripMenuItem3"), Part(form, "dlgSave"), file)
+        Assert.Equal(lines, IO.File.ReadAllLines(file))
+        Part(form, "btnClear").PerformClick()
+        ClickFileDialog(Part(form, "ToolStripMenuItem1"), Part(form, "dlgOpen"), file)
+        Dim pairs = inputs.Concat(results).ToArray()
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            Assert.Equal(pairs(i + 1), Part(form, pairs(i)).Text)
+        Next
+        form.Close()
+    End Sub
+
     Function TempFile() As String
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
     End Function
