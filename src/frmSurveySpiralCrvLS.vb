@@ -1,0 +1,103 @@
+Public Class frmSurveySpiralCrvLS
+
+    'inputs: spiral angle in degrees, radius in ft or m
+    Dim strInputAngS As String
+    Dim blnInputAngS As Boolean
+    Dim dblInputAngS As Double
+    Dim strInputR As String
+    Dim blnInputR As Boolean
+    Dim dblInputR As Double
+    Dim dblOutput As Double
+    Dim strMetric As String
+
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        ' Without both numbers the previous result stays shown.
+        If blnInputAngS = True And blnInputR = True Then
+            ' Ls = 2R(theta s) with the angle turned into radians.
+            dblOutput = 2 * dblInputR * dblInputAngS * Math.PI / 180
+            lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        End If
+    End Sub
+
+    Private Sub txtbxAngS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxAngS.TextChanged
+        strInputAngS = txtbxAngS.Text
+        blnInputAngS = Double.TryParse(strInputAngS, dblInputAngS)
+    End Sub
+
+    Private Sub txtbxR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxR.TextChanged
+        strInputR = txtbxR.Text
+        blnInputR = Double.TryParse(strInputR, dblInputR)
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+        PrintForm1.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        Dim dlgResult As DialogResult
+        Dim outFile As System.IO.StreamWriter
+
+        dlgResult = dlgSave.ShowDialog()
+        If dlgResult = Windows.Forms.DialogResult.OK Then
+            ' Lines: title, unit word, theta s, R, result; Open reads them in this order.
+            outFile = New System.IO.StreamWriter(dlgSave.FileName, False)
+            outFile.WriteLine(txtbxTitle.Text)
+            If cbxMetric.Checked = True Then
+                outFile.WriteLine("Metric")
+            Else
+                outFile.WriteLine("English")
+            End If
+            outFile.WriteLine(txtbxAngS.Text)
+            outFile.WriteLine(txtbxR.Text)
+            outFile.WriteLine(lblOutput.Text)
+            outFile.Close()
+        End If
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        Dim dlgResult As DialogResult
+        Dim inFile As System.IO.StreamReader
+
+        dlgResult = dlgOpen.ShowDialog()
+        If dlgResult = Windows.Forms.DialogResult.OK Then
+            inFile = New System.IO.StreamReader(dlgOpen.FileName)
+            txtbxTitle.Text = inFile.ReadLine()
+            strMetric = inFile.ReadLine()
+            If strMetric = "Metric" Then
+                cbxMetric.Checked = True
+            Else
+                cbxMetric.Checked = False
+            End If
+            txtbxAngS.Text = inFile.ReadLine()
+            txtbxR.Text = inFile.ReadLine()
+            lblOutput.Text = inFile.ReadLine()
+            inFile.Close()
+        End If
+    End Sub
+
+    Private Sub ReferenceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenceToolStripMenuItem.Click
+        Dim frmRefs As New frmReferences
+        frmRefs.Show(Me)
+    End Sub
+
+    Private Sub ConversionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConversionsToolStripMenuItem.Click
+        Dim frmUnitConv As New frmUnitConversion
+        frmUnitConv.Show(Me)
+    End Sub
+
+    Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click
+        Process.Start("C:\Windows\System32\Calc.exe")
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        txtbxTitle.Text = ""
+        txtbxAngS.Text = ""
+        txtbxR.Text = ""
+        lblOutput.Text = ""
+    End Sub
+
+End Class
