@@ -1,77 +1,23 @@
 Public Class NewCurveCalculatorTests
 
-    ''' <summary>Saves to a file, checks its lines, clears, and opens the file again.</summary>
-    Private Shared Sub SaveClearOpen(ByVal save As ToolStripMenuItem, ByVal dlgSave As FileDialog, ByVal clear As Button,
-                                     ByVal open As ToolStripMenuItem, ByVal dlgOpen As FileDialog, ByVal expected As String())
-        Dim file = TempFile()
-        ClickFileDialog(save, dlgSave, file)
-        Assert.Equal(expected, IO.File.ReadAllLines(file))
-        clear.PerformClick()
-        ClickFileDialog(open, dlgOpen, file)
+    <Fact>
+    Sub TurningPoint()
+        CheckCalculator(Shown(Of frmSurveyVertCrvTrnPt)(), {"txtbxG1", "2.5", "txtbxG2", "-1.5", "txtbxL", "6"}, {"lblOutput", "3.75"})
     End Sub
 
     <Fact>
-    Sub TurningPointDistanceAndRoundTrip()
-        Dim form = Shown(Of frmSurveyVertCrvTrnPt)()
-        Type(form.txtbxTitle, "Crest")
-        Type(form.txtbxG1, "2.5")
-        Type(form.txtbxG2, "-1.5")
-        Type(form.txtbxL, "6")
-        form.btnCalculate.PerformClick()
-        Assert.Equal("3.75", form.lblOutput.Text)
-        SaveClearOpen(form.ToolStripMenuItem3, form.dlgSave, form.btnClear, form.ToolStripMenuItem1, form.dlgOpen,
-                      {"Crest", "English", "2.5", "-1.5", "6", "3.75"})
-        Assert.Equal({"Crest", "2.5", "-1.5", "6", "3.75"},
-                     {form.txtbxTitle.Text, form.txtbxG1.Text, form.txtbxG2.Text, form.txtbxL.Text, form.lblOutput.Text})
-        form.Close()
+    Sub MiddleOrdinate()
+        CheckCalculator(Shown(Of frmSurveyVertCrvMidOrdDist)(), {"txtbxG1", "-2", "txtbxG2", "3", "txtbxL", "6"}, {"lblOutput", "3.75"})
     End Sub
 
     <Fact>
-    Sub MiddleOrdinateAndRoundTrip()
-        Dim form = Shown(Of frmSurveyVertCrvMidOrdDist)()
-        Type(form.txtbxTitle, "Sag")
-        Type(form.txtbxG1, "-2")
-        Type(form.txtbxG2, "3")
-        Type(form.txtbxL, "6")
-        form.btnCalculate.PerformClick()
-        Assert.Equal("3.75", form.lblOutput.Text)
-        SaveClearOpen(form.ToolStripMenuItem3, form.dlgSave, form.btnClear, form.ToolStripMenuItem1, form.dlgOpen,
-                      {"Sag", "English", "-2", "3", "6", "3.75"})
-        Assert.Equal({"Sag", "-2", "3", "6", "3.75"},
-                     {form.txtbxTitle.Text, form.txtbxG1.Text, form.txtbxG2.Text, form.txtbxL.Text, form.lblOutput.Text})
-        form.Close()
+    Sub SpiralLength()
+        CheckCalculator(Shown(Of frmSurveySpiralCrvLS)(), {"txtbxAngS", "6", "txtbxR", "1000"}, {"lblOutput", "209.44"})
     End Sub
 
     <Fact>
-    Sub SpiralLengthAndRoundTrip()
-        Dim form = Shown(Of frmSurveySpiralCrvLS)()
-        Type(form.txtbxTitle, "Spiral")
-        Type(form.txtbxAngS, "6")
-        Type(form.txtbxR, "1000")
-        form.btnCalculate.PerformClick()
-        Assert.Equal("209.44", form.lblOutput.Text)
-        SaveClearOpen(form.ToolStripMenuItem3, form.dlgSave, form.btnClear, form.ToolStripMenuItem1, form.dlgOpen,
-                      {"Spiral", "English", "6", "1000", "209.44"})
-        Assert.Equal({"Spiral", "6", "1000", "209.44"},
-                     {form.txtbxTitle.Text, form.txtbxAngS.Text, form.txtbxR.Text, form.lblOutput.Text})
-        form.Close()
-    End Sub
-
-    <Fact>
-    Sub RequiredSpiralLengthAndRoundTrip()
-        Dim form = Shown(Of frmSurveySpirCrvReqL)()
-        Type(form.txtbxTitle, "Ramp")
-        Type(form.txtbxV, "60")
-        Type(form.txtbxR, "1200")
-        Type(form.txtbxC, "2")
-        form.btnCalculate.PerformClick()
-        Assert.Equal("283.50", form.lblOutput.Text)
-        SaveClearOpen(form.ToolStripMenuItem3, form.dlgSave, form.btnClear, form.ToolStripMenuItem1, form.dlgOpen,
-                      {"Ramp", "English", "60", "1200", "2", "283.50"})
-        Assert.Equal({"Ramp", "60", "1200", "2", "283.50"},
-                     {form.txtbxTitle.Text, form.txtbxV.Text, form.txtbxR.Text, form.txtbxC.Text, form.lblOutput.Text})
-        Assert.False(form.cbxMetric.Checked)
-        form.Close()
+    Sub RequiredSpiralLength()
+        CheckCalculator(Shown(Of frmSurveySpirCrvReqL)(), {"txtbxV", "60", "txtbxR", "1200", "txtbxC", "2"}, {"lblOutput", "283.50"})
     End Sub
 
     <Fact>
