@@ -1,0 +1,3 @@
+#!/bin/sh
+# Stand-in for the web browser: prints the address it was asked to open.
+echo "Web browser: open http://www.prinenia.com${*:+ $*}"
