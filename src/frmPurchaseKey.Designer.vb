@@ -35,7 +35,7 @@ Partial Class frmPurchaseKey
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(410, 33)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "A purchase key is required to continue using CE CALC - Surveying Calculator."
+        Me.Label1.Text = "A purchase key is required to continue using this program."
         '
         'Label2
         '
@@ -77,7 +77,7 @@ Partial Class frmPurchaseKey
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmPurchaseKey"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "CE CALC - Purchase Key Required"
+        Me.Text = "Purchase Key Required"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

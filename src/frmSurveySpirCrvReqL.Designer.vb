@@ -290,7 +290,7 @@ Partial Class frmSurveySpirCrvReqL
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmSurveySpirCrvReqL"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "CE CALC - Curve Geometry - Calculate the Required Length of a Spiral"
+        Me.Text = "Curve Geometry - Calculate the Required Length of a Spiral"
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()

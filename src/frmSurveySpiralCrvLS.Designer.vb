@@ -258,7 +258,7 @@ Partial Class frmSurveySpiralCrvLS
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmSurveySpiralCrvLS"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "CE CALC - Curve Geometry - Calculate the Length of a Spiral"
+        Me.Text = "Curve Geometry - Calculate the Length of a Spiral"
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()

@@ -305,7 +305,7 @@ Partial Class frmSurveyVertCrvMidOrdDist
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmSurveyVertCrvMidOrdDist"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "CE CALC - Curve Geometry - Calculate the Middle Ordinate of a Vertical Curve"
+        Me.Text = "Curve Geometry - Calculate the Middle Ordinate of a Vertical Curve"
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)

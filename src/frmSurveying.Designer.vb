@@ -194,7 +194,7 @@ Partial Class frmSurveying
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmSurveying"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "CE CALC - Surveying Calculator - Topographic Surveying"
+        Me.Text = "Surveying Calculator - Topographic Surveying"
         Me.ResumeLayout(False)
 
     End Sub

@@ -17,13 +17,15 @@ Module FormDriver
         box.Text = text
     End Sub
 
-    ''' <summary>Clicks, and hands the modal dialog that the click opens to answer.</summary>
+    ''' <summary>
+    ''' Clicks, and hands the modal dialog that the click opens to answer, again on each tick until
+    ''' the dialog has closed (an answer given before the dialog is shown does nothing).
+    ''' </summary>
     Sub ClickAnswering(ByVal click As Action, ByVal answer As Action(Of Form))
         Dim opened As Integer = Application.OpenForms.Count
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   If Application.OpenForms.Count > opened Then
-                                       timer.Stop()
+                                   If Application.OpenForms.Count > opened AndAlso Application.OpenForms(Application.OpenForms.Count - 1).Visible Then
                                        answer(Application.OpenForms(Application.OpenForms.Count - 1))
                                    End If
                                End Sub
