@@ -74,6 +74,21 @@ Module FormDriver
         form.Close()
     End Sub
 
+    ''' <summary>Clicks each menu button and checks that it opens one more window of its type, owned by the menu.</summary>
+    Sub CheckMenu(ByVal menu As Form, ByVal buttons As Dictionary(Of Button, Type))
+        For Each pair In buttons
+            Dim before = menu.OwnedForms.Length
+            pair.Key.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(before + 1, menu.OwnedForms.Length)
+            Assert.IsType(pair.Value, menu.OwnedForms.Last())
+        Next
+        For Each owned In menu.OwnedForms
+            owned.Close()
+        Next
+        menu.Close()
+    End Sub
+
     Function TempFile() As String
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
     End Function

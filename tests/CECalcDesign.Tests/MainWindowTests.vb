@@ -8,7 +8,7 @@ Public Class MainWindowTests
 
     Private Sub Answer(ByVal click As Action, ByVal button As String)
         ClickAnswering(click, Sub(dialog)
-                                  answered.Add(dialog)
+                                  If Not answered.Contains(dialog) Then answered.Add(dialog)
                                   dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = button).PerformClick()
                               End Sub)
         Application.DoEvents()

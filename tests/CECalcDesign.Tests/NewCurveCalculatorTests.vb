@@ -45,33 +45,22 @@ Public Class NewCurveCalculatorTests
     <Fact>
     Sub CurveMenuOpensEachCalculatorOwnedByTheMenu()
         Dim form = Shown(Of frmCurve)()
-        Dim expected As New List(Of Tuple(Of Button, Type)) From {
-            Tuple.Create(form.btnHorCrvAng, GetType(frmSurveyArcL)),
-            Tuple.Create(form.btnHorCrvLCh, GetType(frmSurveyChordLngth)),
-            Tuple.Create(form.btnHorCrvRad, GetType(frmSurveyRadius)),
-            Tuple.Create(form.btnHorCrvDeg, GetType(frmSurveyDegCrv)),
-            Tuple.Create(form.btnHorCrvLC, GetType(frmSurveyCrvL)),
-            Tuple.Create(form.btnHorCrvPIPC, GetType(frmSurveyDistPItoPC)),
-            Tuple.Create(form.btnHorCrvTanOff, GetType(frmSurveyTanOff)),
-            Tuple.Create(form.btnHorCrvOffAng, GetType(frmSurveyIntAngle)),
-            Tuple.Create(form.btnVertCrvGrdChng, GetType(frmSurveyGrdChngeRt)),
-            Tuple.Create(form.btnVertCrvPntElev, GetType(frmSurveyVertCrvPntEl)),
-            Tuple.Create(form.btnVertCrvTrnPt, GetType(frmSurveyVertCrvTrnPt)),
-            Tuple.Create(form.btnVertCrvMdlOrd, GetType(frmSurveyVertCrvMidOrdDist)),
-            Tuple.Create(form.btnSpirCrvLngth, GetType(frmSurveySpiralCrvLS)),
-            Tuple.Create(form.btnSpirCrvDeflAng, GetType(frmSurveySpiralCrvDeflAng)),
-            Tuple.Create(form.btnSpirCrvReqLngth, GetType(frmSurveySpirCrvReqL))}
-        For Each pair In expected
-            Dim before = form.OwnedForms.Length
-            pair.Item1.PerformClick()
-            Application.DoEvents()
-            Assert.Equal(before + 1, form.OwnedForms.Length)
-            Assert.IsType(pair.Item2, form.OwnedForms.Last())
-        Next
-        For Each owned In form.OwnedForms
-            owned.Close()
-        Next
-        form.Close()
+        CheckMenu(form, New Dictionary(Of Button, Type) From {
+            {form.btnHorCrvAng, GetType(frmSurveyArcL)},
+            {form.btnHorCrvLCh, GetType(frmSurveyChordLngth)},
+            {form.btnHorCrvRad, GetType(frmSurveyRadius)},
+            {form.btnHorCrvDeg, GetType(frmSurveyDegCrv)},
+            {form.btnHorCrvLC, GetType(frmSurveyCrvL)},
+            {form.btnHorCrvPIPC, GetType(frmSurveyDistPItoPC)},
+            {form.btnHorCrvTanOff, GetType(frmSurveyTanOff)},
+            {form.btnHorCrvOffAng, GetType(frmSurveyIntAngle)},
+            {form.btnVertCrvGrdChng, GetType(frmSurveyGrdChngeRt)},
+            {form.btnVertCrvPntElev, GetType(frmSurveyVertCrvPntEl)},
+            {form.btnVertCrvTrnPt, GetType(frmSurveyVertCrvTrnPt)},
+            {form.btnVertCrvMdlOrd, GetType(frmSurveyVertCrvMidOrdDist)},
+            {form.btnSpirCrvLngth, GetType(frmSurveySpiralCrvLS)},
+            {form.btnSpirCrvDeflAng, GetType(frmSurveySpiralCrvDeflAng)},
+            {form.btnSpirCrvReqLngth, GetType(frmSurveySpirCrvReqL)}})
     End Sub
 
 End Class
