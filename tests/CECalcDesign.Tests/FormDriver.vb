@@ -90,7 +90,8 @@ Module FormDriver
     End Sub
 
     Function TempFile() As String
-        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Return Path.Combine(folder, "calculation.txt")
     End Function
 
 End Module
