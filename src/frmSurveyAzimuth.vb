@@ -14,10 +14,11 @@ Public Class frmSurveyAzimuth
         ' The flags come from the TextChanged handlers, so this runs only while both boxes parse;
         ' otherwise the last result stays shown.
         If blnInputDep And blnInputLat Then
-            ' 57.295779513 is 180/pi, turning Atan's radians into degrees; Dep 100, Lat 100 gives
-            ' Atan(1) = 0.7854 rad = 45.00. Results stay between -90 and 90; Lat 0 gives +/-90,
-            ' and both 0 give NaN.
-            dblOutput = Math.Atan(dblInputDep / dblInputLat) * 57.295779513
+            ' 57.295779513 is 180/pi, turning Atan2's radians into degrees; Dep 100, Lat 100 gives
+            ' 0.7854 rad = 45.00. Atan2 keeps the quadrant, and a negative result gets 360 added,
+            ' so results run from 0 to 360 (Dep -100, Lat -100 gives 225.00); both 0 give 0.
+            dblOutput = Math.Atan2(dblInputDep, dblInputLat) * 57.295779513
+            If dblOutput < 0 Then dblOutput += 360
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
         End If
 

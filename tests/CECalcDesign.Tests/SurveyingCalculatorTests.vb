@@ -4,6 +4,7 @@ Public Class SurveyingCalculatorTests
     <Fact>
     Sub Azimuth()
         CheckCalculator(Shown(Of frmSurveyAzimuth)(), {"txtbxDep", "100", "txtbxLat", "100"}, {"lblOutput", "45.00"})
+        CheckCalculator(Shown(Of frmSurveyAzimuth)(), {"txtbxDep", "-100", "txtbxLat", "-100"}, {"lblOutput", "225.00"})
     End Sub
 
     <Fact>
