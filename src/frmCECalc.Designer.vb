@@ -26,7 +26,7 @@ Partial Class frmCECalc
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.btnUnitConversions = New System.Windows.Forms.Button()
         Me.btnSurveying = New System.Windows.Forms.Button()
-        Me.btnTraffic = New System.Windows.Forms.Button()
+        Me.btnCurve = New System.Windows.Forms.Button()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
@@ -72,15 +72,15 @@ Partial Class frmCECalc
         Me.btnSurveying.Text = "Topographic Surveying"
         Me.btnSurveying.UseVisualStyleBackColor = True
         '
-        'btnTraffic
+        'btnCurve
         '
-        Me.btnTraffic.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnTraffic.Location = New System.Drawing.Point(12, 37)
-        Me.btnTraffic.Name = "btnTraffic"
-        Me.btnTraffic.Size = New System.Drawing.Size(203, 33)
-        Me.btnTraffic.TabIndex = 46
-        Me.btnTraffic.Text = "Curve Geometry"
-        Me.btnTraffic.UseVisualStyleBackColor = True
+        Me.btnCurve.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCurve.Location = New System.Drawing.Point(12, 37)
+        Me.btnCurve.Name = "btnCurve"
+        Me.btnCurve.Size = New System.Drawing.Size(203, 33)
+        Me.btnCurve.TabIndex = 46
+        Me.btnCurve.Text = "Curve Geometry"
+        Me.btnCurve.UseVisualStyleBackColor = True
         '
         'Label7
         '
@@ -176,7 +176,7 @@ Partial Class frmCECalc
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.btnTraffic)
+        Me.Controls.Add(Me.btnCurve)
         Me.Controls.Add(Me.btnSurveying)
         Me.Controls.Add(Me.btnUnitConversions)
         Me.Controls.Add(Me.PictureBox1)
@@ -197,7 +197,7 @@ Partial Class frmCECalc
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents btnUnitConversions As System.Windows.Forms.Button
     Friend WithEvents btnSurveying As System.Windows.Forms.Button
-    Friend WithEvents btnTraffic As System.Windows.Forms.Button
+    Friend WithEvents btnCurve As System.Windows.Forms.Button
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label

@@ -82,7 +82,7 @@ Public Class frmCECalc
         form.Show(Me)
     End Sub
 
-    Private Sub btnTraffic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTraffic.Click
+    Private Sub btnCurve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCurve.Click
         Dim form As New frmCurve
         form.Show(Me)
     End Sub

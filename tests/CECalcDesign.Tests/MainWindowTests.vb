@@ -49,7 +49,7 @@ Public Class MainWindowTests
     <Fact>
     Sub EachButtonOpensItsWindow()
         Dim form = Started()
-        form.btnTraffic.PerformClick()
+        form.btnCurve.PerformClick()
         form.btnSurveying.PerformClick()
         form.btnUnitConversions.PerformClick()
         form.btnReferences.PerformClick()
