@@ -38,16 +38,16 @@ Public Class frmSurveyAzimuth
     End Sub
     ' The print procedure here uses the PrintForm from Visual Basic PowerPacks. This will capture the form to the printer as presented on the screen. This was reported to work in Win7, WinXP, and Win8. If don't wish to use this procedure then comment out or just remove the Visual Basic PowerPacks from the References.
     ' This will close the form and return to the main screen where a new calculation or selection can be made.
-    Private Sub ToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub CloseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
     ' This will print the form to the selected printer.
-    Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
     End Sub
     ' This will save the data on screen to an organized text file to be re-opened by this program. The data will be stored as string and numbers to make it easy to recall.
     ' Open a stream writer, write to the text file, and close the StreamWriter
-    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub SaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem.Click
 
         Dim resultSave As DialogResult
 
@@ -74,7 +74,7 @@ Public Class frmSurveyAzimuth
         End If
     End Sub
     'Open a stream reader, read the text file, write to the form, and close the StreamReader
-    Private Sub ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim resultOpen As DialogResult
         resultOpen = dlgOpen.ShowDialog()
 

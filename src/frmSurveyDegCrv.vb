@@ -42,19 +42,19 @@ Public Class frmSurveyDegCrv
 
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub CloseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         'Close the Form (and all associated items) by clicking this menu item
         Me.Close()
 
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         'Print the form by selecting this item from the Menu (uses Microsoft.VisualBasic.PowerPacks.Printing).
         PrintForm1.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub SaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         'save form outputs to a file in the location specified by the user prior to saving.
         'At prompting, save as a text file (.txt extension)
         Dim dr0 As DialogResult = dlgSave.ShowDialog()
@@ -78,7 +78,7 @@ Public Class frmSurveyDegCrv
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         'open a text file that was created form a previous saved file
         Dim dr0 As DialogResult = dlgOpen.ShowDialog()
         If Not dr0 = System.Windows.Forms.DialogResult.OK Then

@@ -53,11 +53,11 @@ Public Class frmSurveyLatDep
         blnInputAz = Double.TryParse(strInputAz, dblInputAz)
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         PrintForm1.Print(Me, PrintOption.FullWindow)
     End Sub
 
@@ -66,7 +66,7 @@ Public Class frmSurveyLatDep
     ''' file is overwritten. Open reads the lines back by position, so both orders must stay the
     ''' same.
     ''' </summary>
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Dim wrtr As StreamWriter
 
         If (dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK) Then
@@ -92,7 +92,7 @@ Public Class frmSurveyLatDep
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim reader As StreamReader
 
         If (dlgOpen.ShowDialog() = Windows.Forms.DialogResult.OK) Then

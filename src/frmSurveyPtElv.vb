@@ -195,18 +195,18 @@ Public Class frmSurveyPtElv
     End Sub
     '/*------------------------------------------------------------------------*/'
     'File-Close
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
     '/*------------------------------------------------------------------------*/'
     'File-Print
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         ' Only the client area is printed, without the title bar or borders.
         PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
     End Sub
     '/*------------------------------------------------------------------------*/'
     'File-Save
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
 
         Dim dlgSaveReturn As DialogResult = dlgSave.ShowDialog()
         Dim SWSave As IO.StreamWriter
@@ -258,7 +258,7 @@ Public Class frmSurveyPtElv
     End Sub
     '/*------------------------------------------------------------------------*/'
     'File-Open
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim dlgOpenReturn As DialogResult = dlgOpen.ShowDialog()
         Dim SRdr As IO.StreamReader
 

@@ -147,22 +147,22 @@ Public Class frmSurveyPtElvIncl
         blnInputAngle2 = Double.TryParse(strInputAngle2, dblInputAngle2)
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub CloseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         PrintForm1.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub SaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Dim SaveFileReturnValue As DialogResult
         SaveFileReturnValue = dlgSave.ShowDialog()
         If SaveFileReturnValue = Windows.Forms.DialogResult.OK Then
             ' False overwrites any existing file rather than appending.
             Dim FileOut As New IO.StreamWriter(dlgSave.FileName, False)
 
-            ' The line order here must match the read order in ToolStripMenuItem1_Click exactly:
+            ' The line order here must match the read order in OpenToolStripMenuItem_Click exactly:
             ' title, unit word, HI, C, K, then point 1 and point 2 fields, then both result
             ' labels.
             FileOut.WriteLine(txtbxTitle.Text)
@@ -192,7 +192,7 @@ Public Class frmSurveyPtElvIncl
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim OpenFileReturnValue As DialogResult
         OpenFileReturnValue = dlgOpen.ShowDialog()
         If OpenFileReturnValue = Windows.Forms.DialogResult.OK Then

@@ -189,16 +189,16 @@ Public Class frmSurveyTravArea
         lblOutput3.Text = ""
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click  'FILE / CLOSE MENU SELECTION 
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click  'FILE / CLOSE MENU SELECTION 
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click 'FILE / PRINT MENU SELECTION 
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click 'FILE / PRINT MENU SELECTION 
         ' Only the client area is printed, not the title bar or border.
         PrintForm1.Print(Me, PrintForm.PrintOption.ClientAreaOnly)
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click 'FILE / SAVE MENU SELECTION
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click 'FILE / SAVE MENU SELECTION
         Dim dlgresults As DialogResult = dlgSave.ShowDialog
 
         If dlgresults = Windows.Forms.DialogResult.OK Then
@@ -229,7 +229,7 @@ Public Class frmSurveyTravArea
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click 'FILE / OPEN MENU SELECTION
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click 'FILE / OPEN MENU SELECTION
         Dim dlgresults As DialogResult = dlgOpen.ShowDialog
 
         If dlgresults = Windows.Forms.DialogResult.OK Then

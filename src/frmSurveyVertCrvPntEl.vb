@@ -53,11 +53,11 @@ Public Class frmSurveyVertCrvPntEl
         blnInputElBVC = Double.TryParse(strInputElBVC, dblInputElBVC)
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
     End Sub
 
@@ -65,7 +65,7 @@ Public Class frmSurveyVertCrvPntEl
     ''' The file holds seven lines: title, unit word, R, X, G1, ElBVC, then the result. Open reads
     ''' them back in this same order.
     ''' </summary>
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Dim DialogResult As System.Windows.Forms.DialogResult
         Dim Writer As StreamWriter
         DialogResult = dlgSave.ShowDialog()
@@ -88,7 +88,7 @@ Public Class frmSurveyVertCrvPntEl
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim DialogResult As System.Windows.Forms.DialogResult
         Dim Reader As StreamReader
         DialogResult = dlgOpen.ShowDialog()

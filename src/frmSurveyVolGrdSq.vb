@@ -163,7 +163,7 @@ Public Class frmSurveyVolGrdSq
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub SaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem.Click
 
         Dim ioSave As System.Windows.Forms.DialogResult = dlgSave.ShowDialog
         Dim strmWrite As StreamWriter
@@ -204,7 +204,7 @@ Public Class frmSurveyVolGrdSq
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim ioOpen As System.Windows.Forms.DialogResult = dlgOpen.ShowDialog
         Dim strmReader As StreamReader
 
@@ -245,12 +245,12 @@ Public Class frmSurveyVolGrdSq
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         ' ClientAreaOnly prints the form's contents without the window frame.
         PrintForm1.Print(Me, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub CloseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
 

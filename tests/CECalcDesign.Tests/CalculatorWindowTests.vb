@@ -20,7 +20,7 @@ Public Class CalculatorWindowTests
         Dim form = Shown(Of frmSurveyCrvL)()
         Dim page = Path.Combine(Path.GetTempPath(), "frmSurveyCrvL.png")
         IO.File.Delete(page)
-        form.ToolStripMenuItem4.PerformClick()
+        form.PrintToolStripMenuItem.PerformClick()
         Using image As New Bitmap(page)
             Assert.Equal(form.ClientSize, image.Size)
         End Using
@@ -30,7 +30,7 @@ Public Class CalculatorWindowTests
     <Fact>
     Sub CloseClosesTheWindow()
         Dim form = Shown(Of frmSurveyRadius)()
-        form.ToolStripMenuItem2.PerformClick()
+        form.CloseToolStripMenuItem.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
 

@@ -63,10 +63,10 @@ Module FormDriver
             lines.Add(results(i + 1))
         Next
         Dim file = TempFile()
-        ClickFileDialog(Part(form, "ToolStripMenuItem3"), Part(form, "dlgSave"), file)
+        ClickFileDialog(Part(form, "SaveToolStripMenuItem"), Part(form, "dlgSave"), file)
         Assert.Equal(lines, IO.File.ReadAllLines(file))
         Part(form, "btnClear").PerformClick()
-        ClickFileDialog(Part(form, "ToolStripMenuItem1"), Part(form, "dlgOpen"), file)
+        ClickFileDialog(Part(form, "OpenToolStripMenuItem"), Part(form, "dlgOpen"), file)
         Dim pairs = inputs.Concat(results).ToArray()
         For i As Integer = 0 To pairs.Length - 1 Step 2
             Assert.Equal(pairs(i + 1), Part(form, pairs(i)).Text)

@@ -31,11 +31,11 @@ Public Class NewCurveCalculatorTests
         form.btnCalculate.PerformClick()
         Assert.Equal("73.05", form.lblOutput.Text)
         Dim file = TempFile()
-        ClickFileDialog(form.ToolStripMenuItem3, form.dlgSave, file)
+        ClickFileDialog(form.SaveToolStripMenuItem, form.dlgSave, file)
         Assert.Equal({"Metric ramp", "Metric", "80", "250", "0.6", "73.05"}, IO.File.ReadAllLines(file))
         form.btnClear.PerformClick()
         form.cbxMetric.Checked = False
-        ClickFileDialog(form.ToolStripMenuItem1, form.dlgOpen, file)
+        ClickFileDialog(form.OpenToolStripMenuItem, form.dlgOpen, file)
         Assert.True(form.cbxMetric.Checked)
         form.btnCalculate.PerformClick()
         Assert.Equal("73.05", form.lblOutput.Text)
