@@ -15,7 +15,7 @@ Public Class frmSurveyCrvL
         ' Both flags are kept current by the TextChanged handlers, so a click with an empty or
         ' unparsable entry leaves the previous result shown.
         If blnInputR = True And blnInputI = True Then
-            dblOutput = dblInputR * dblInputI * 0.017453292522222223
+            dblOutput = dblInputR * dblInputI * (3.141592654 / 180)
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
         End If
 
