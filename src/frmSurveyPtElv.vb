@@ -61,31 +61,31 @@ Public Class frmSurveyPtElv
             dblOutput1 = dblInputHI - dblInputR1
             ' The difference is rounded to two decimals for display. For example, HI 105.25 and R
             ' 3.10 with point 7 give "Pt. 7, El. 102.15".
-            lblOutput1.Text = "Pt. " & CStr(IntInputPt1) & ", " & "El. " & FormatNumber(CStr(dblOutput1), 2)
+            lblOutput1.Text = "Pt. " & IntInputPt1 & ", " & "El. " & FormatNumber(CStr(dblOutput1), 2)
         End If
 
         'Give output for second row of valid inputs   
         If blnInputHI And blnInputPt2 And blnInputR2 Then
             dblOutput2 = dblInputHI - dblInputR2
-            lblOutput2.Text = "Pt. " & CStr(IntInputPt2) & ", " & "El. " & FormatNumber(CStr(dblOutput2), 2)
+            lblOutput2.Text = "Pt. " & IntInputPt2 & ", " & "El. " & FormatNumber(CStr(dblOutput2), 2)
         End If
 
         'Give output for third row of valid inputs   
         If blnInputHI And blnInputPt3 And blnInputR3 Then
             dblOutput3 = dblInputHI - dblInputR3
-            lblOutput3.Text = "Pt. " & CStr(IntInputPt3) & ", " & "El. " & FormatNumber(CStr(dblOutput3), 2)
+            lblOutput3.Text = "Pt. " & IntInputPt3 & ", " & "El. " & FormatNumber(CStr(dblOutput3), 2)
         End If
 
         'Give output for fourth row of valid inputs   
         If blnInputHI And blnInputPt4 And blnInputR4 Then
             dblOutput4 = dblInputHI - dblInputR4
-            lblOutput4.Text = "Pt. " & CStr(IntInputPt4) & ", " & "El. " & FormatNumber(CStr(dblOutput4), 2)
+            lblOutput4.Text = "Pt. " & IntInputPt4 & ", " & "El. " & FormatNumber(CStr(dblOutput4), 2)
         End If
 
         'Give output for fifth row of valid inputs   
         If blnInputHI And blnInputPt5 And blnInputR5 Then
             dblOutput5 = dblInputHI - dblInputR5
-            lblOutput5.Text = "Pt. " & CStr(IntInputPt5) & ", " & "El. " & FormatNumber(CStr(dblOutput5), 2)
+            lblOutput5.Text = "Pt. " & IntInputPt5 & ", " & "El. " & FormatNumber(CStr(dblOutput5), 2)
         End If
 
     End Sub

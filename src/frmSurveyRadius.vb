@@ -15,7 +15,7 @@ Public Class frmSurveyRadius
             ' Radius = 5729.6 / D with D in degrees, e.g. D = 2 gives 2864.8; the metric checkbox
             ' does not change the constant.
             dblOutput = 5729.6 / dblInputD
-            lblOutput.Text = FormatNumber((dblOutput.ToString), 2)
+            lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
         End If
 
 
@@ -69,7 +69,7 @@ Public Class frmSurveyRadius
         If objValue = Windows.Forms.DialogResult.OK Then
             fileIN = New System.IO.StreamReader(dlgOpen.FileName)
 
-            txtbxTitle.Text = CStr(fileIN.ReadLine)
+            txtbxTitle.Text = fileIN.ReadLine
             strMetric = fileIN.ReadLine
             ' Any line other than exactly "Metric", including a missing one, turns the checkbox
             ' off.
@@ -80,10 +80,10 @@ Public Class frmSurveyRadius
             End If
             ' Setting this text fires TextChanged, which re-parses D so Calculate works on the
             ' loaded value.
-            txtbxD.Text = CStr(fileIN.ReadLine)
+            txtbxD.Text = fileIN.ReadLine
 
 
-            lblOutput.Text = CStr(fileIN.ReadLine)
+            lblOutput.Text = fileIN.ReadLine
 
             fileIN.Close()
         End If

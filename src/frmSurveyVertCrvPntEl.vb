@@ -66,10 +66,10 @@ Public Class frmSurveyVertCrvPntEl
     ''' them back in this same order.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim DialogResult As System.Windows.Forms.DialogResult
+        Dim dlgResult As System.Windows.Forms.DialogResult
         Dim Writer As StreamWriter
-        DialogResult = dlgSave.ShowDialog()
-        If DialogResult = System.Windows.Forms.DialogResult.OK Then
+        dlgResult = dlgSave.ShowDialog()
+        If dlgResult = System.Windows.Forms.DialogResult.OK Then
             ' False overwrites any existing file instead of appending.
             Writer = New StreamWriter(dlgSave.FileName, False)
             Writer.WriteLine(txtbxTitle.Text)
@@ -89,10 +89,10 @@ Public Class frmSurveyVertCrvPntEl
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        Dim DialogResult As System.Windows.Forms.DialogResult
+        Dim dlgResult As System.Windows.Forms.DialogResult
         Dim Reader As StreamReader
-        DialogResult = dlgOpen.ShowDialog()
-        If DialogResult = Windows.Forms.DialogResult.OK Then
+        dlgResult = dlgOpen.ShowDialog()
+        If dlgResult = Windows.Forms.DialogResult.OK Then
             Reader = New StreamReader(dlgOpen.FileName)
             txtbxTitle.Text = Reader.ReadLine()
             strMetric = Reader.ReadLine
